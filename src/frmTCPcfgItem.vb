@@ -238,13 +238,14 @@ Public Class frmTCPcfgItem
             cmbRisorsaDispositivo.SelectedIndex = c.rs485_resource_id
             cmbMBreqTipo.SelectedIndex = 2
         End If
-        cmbTipoDato.SelectedIndex = c.rs485_data_type
         cmb485num.SelectedIndex = c.rs485
         numMBaddr.Value = c.rs485_addr
 
         txtNome.Text = c.nome
         numTCPreg.Value = c.tcp_reg_addr + 1
         cmbMBreqTipo_SelectedIndexChanged(Nothing, Nothing)
+        ' Set after the call above, which resets the data type to its request type's default.
+        cmbTipoDato.SelectedIndex = c.rs485_data_type
     End Sub
 
     Private Sub cmbTipoDispositivo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDispositivo.SelectedIndexChanged
@@ -366,14 +367,11 @@ Public Class frmTCPcfgItem
     End Function
 
     ''' <summary>
-    ''' Data types 0 and 1 count 2, type 8 counts 1, and all others count 4. regUsed halves these
-    ''' counts.
+    ''' Data types 0, 1 and 8 count 2, and all others count 4. regUsed halves these counts.
     ''' </summary>
     Private Function nregFromDataType(ByVal dt As Integer) As Integer
-        If dt = 0 Or dt = 1 Then
+        If dt = 0 Or dt = 1 Or dt = 8 Then
             Return 2
-        ElseIf dt = 8 Then
-            Return 1
         Else
             Return 4
         End If
