@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class WizardTests
 
     Private Function nuovoItem(ByVal tcp As Integer, ByVal reg As Integer, ByVal dt As Integer, Optional ByVal req As Integer = 2) As clsTCPitem
