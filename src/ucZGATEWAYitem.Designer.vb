@@ -132,7 +132,7 @@ Partial Class ucZGATEWAYitem
         'ucZGATEWAYitem
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightSkyBlue
         Me.Controls.Add(Me.txt485addr)
         Me.Controls.Add(Me.txt485num)
