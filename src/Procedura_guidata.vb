@@ -968,7 +968,12 @@ Public Class Procedura_guidata
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click, HelpToolStripMenuItem.Click, btnHelp.Click
         Dim f As String = IO.Path.Combine(cartellaProgramma(), My.Resources.HelpFile)
         Try
-            Process.Start(f)
+            ' The system's viewer: xdg-open where Mono runs on Unix, the shell on Windows.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start("xdg-open", """" & f & """")
+            Else
+                Process.Start(f)
+            End If
         Catch ex As Exception
             visualizzaMsgErrore(f, ex)
         End Try

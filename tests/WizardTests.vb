@@ -197,4 +197,27 @@ Public Class WizardTests
         Assert.Throws(Of FormatException)(Function() Procedura_guidata.leggiHex(New String() {":0300100001020AE0"}))
         Assert.Throws(Of FormatException)(Function() Procedura_guidata.leggiHex(New String() {":0300100601020ADA", ":00000001FF"}))
     End Sub
+
+    <Fact>
+    Public Sub ChosenLanguageTakesEffectAtTheNextStart()
+        Try
+            Using f As New Procedura_guidata
+                f.impostaLingua("it")
+            End Using
+            Using g As New Procedura_guidata
+                Assert.Equal("Avanti >", g.btnAvanti.Text)
+                Assert.Equal("Non connesso", g.txtStato.Text)
+                Using d As New frmTCPcfgItem(g, g.cfgTCP, 0, g.moduli, g.moduliName, g.risorse, "", g.tipoDato, New Point(0, 0), New Point(800, 600))
+                    Assert.Equal("Annulla", d.btnCancel.Text)
+                End Using
+            End Using
+        Finally
+            Using f As New Procedura_guidata
+                f.impostaLingua("en")
+            End Using
+        End Try
+        Using h As New Procedura_guidata
+            Assert.Equal("Next >", h.btnAvanti.Text)
+        End Using
+    End Sub
 End Class
