@@ -662,12 +662,17 @@ Public Class Procedura_guidata
             visualizzaAttenzione(My.Resources.NonConnessoaZ)
             Exit Sub
         End If
+        Dim valida As Boolean
         Try
-            If Not applicaBloccoCfg(leggiBloccoGateway(pBar2)) Then Throw New IO.InvalidDataException(My.Resources.ErrLoadFileNotValid)
+            valida = applicaBloccoCfg(leggiBloccoGateway(pBar2))
         Catch ex As Exception
             visualizzaMsgErrore(My.Resources.ReadErr, ex)
             Exit Sub
         End Try
+        If Not valida Then
+            visualizzaMsgErrore(My.Resources.ReadErr, Nothing)
+            Exit Sub
+        End If
         visualizzaMsg(My.Resources.ReadOk)
         Tab.SelectedTab = TabPage29
     End Sub
@@ -870,6 +875,10 @@ Public Class Procedura_guidata
         End Using
     End Sub
 
+    Private Sub mostraStato()
+        txtStato.Text = If(connesso, My.Resources.StConnesso, My.Resources.StNonConnesso)
+    End Sub
+
     ''' <summary>
     ''' Puts the gateway into its boot loader, ready for the image's blocks.
     ''' </summary>
@@ -908,7 +917,7 @@ Public Class Procedura_guidata
         Next
         gateway.scriviRegistri(clsModbusTCP.UNIT_GATEWAY, REG_FW_FINE, _
             New UShort() {CUShort(immagineFw.Length >> 16), CUShort(immagineFw.Length And &HFFFF), CUShort(somma)})
-        txtStato.Text = If(connesso, My.Resources.StConnesso, My.Resources.StNonConnesso)
+        mostraStato()
         Return gateway.leggiRegistri(clsModbusTCP.UNIT_GATEWAY, 3, REG_FW_STATO, 1)(0) = 1
     End Function
 
@@ -917,7 +926,7 @@ Public Class Procedura_guidata
     ''' </summary>
     Public Sub interrompiAggiornamento()
         TimerDwn.Stop()
-        txtStato.Text = If(connesso, My.Resources.StConnesso, My.Resources.StNonConnesso)
+        mostraStato()
         gateway.scriviRegistri(clsModbusTCP.UNIT_GATEWAY, REG_FW_COMANDO, New UShort() {0})
     End Sub
 
@@ -927,7 +936,7 @@ Public Class Procedura_guidata
             avviaAggiornamento()
             TimerDwn.Start()
         Catch ex As Exception
-            txtStato.Text = If(connesso, My.Resources.StConnesso, My.Resources.StNonConnesso)
+            mostraStato()
             visualizzaMsgErrore(My.Resources.UpdateFail, ex)
         End Try
     End Sub
@@ -943,7 +952,7 @@ Public Class Procedura_guidata
             End If
         Catch ex As Exception
             TimerDwn.Stop()
-            txtStato.Text = If(connesso, My.Resources.StConnesso, My.Resources.StNonConnesso)
+            mostraStato()
             visualizzaMsgErrore(My.Resources.UpdateFail, ex)
         End Try
     End Sub

@@ -1,9 +1,9 @@
 ' Stand-in for the Modbus TCP gateway, for running and testing the program without the device.
-' Command line: GatewayStub.exe --port 5020 [--http 5080] [--version 1.0.0] [--fw 1.00] [--code 23111] [--device P:A]...
+' Command line: GatewayStub.exe --port 5020 [--http 5080] [--version 1.0.0] [--fw 1.00] [--code 23111] [--device P:A]... [--cfg FILE]
 
 Module Program
     Private Const Usage As String =
-        "usage: GatewayStub.exe --port 5020 [--http 5080] [--version 1.0.0] [--fw 1.00] [--code 23111] [--device P:A]..."
+        "usage: GatewayStub.exe --port 5020 [--http 5080] [--version 1.0.0] [--fw 1.00] [--code 23111] [--device P:A]... [--cfg FILE]"
 
     Function Main(args As String()) As Integer
         Dim port As Integer? = Nothing
@@ -12,6 +12,7 @@ Module Program
         Dim firmware = StubGateway.ParseFirmware("1.00")
         Dim code = CUShort(StubGateway.ConfigMagic)
         Dim devices As New List(Of String)
+        Dim cfg As String = Nothing
         Try
             Dim i = 0
             While i < args.Length
@@ -32,6 +33,7 @@ Module Program
                         Dim p As Integer, a As Integer
                         StubGateway.ParseDevice(value, p, a)
                         devices.Add(value)
+                    Case "--cfg" : cfg = value
                     Case Else : Throw New ArgumentException("unknown option " & name)
                 End Select
                 i += 2
@@ -46,7 +48,11 @@ Module Program
         Dim gateway As New StubGateway(port.Value, devices) With {
             .ProductCode = code, .FirmwareVersion = firmware, .ProgramVersion = version, .HttpPort = http}
         Try
+            If cfg IsNot Nothing Then gateway.LoadConfig(File.ReadAllBytes(cfg))
             gateway.Start()
+        Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is ArgumentException
+            Console.Error.WriteLine("GatewayStub: cannot load " & cfg & ": " & ex.Message)
+            Return 2
         Catch ex As SocketException
             Console.Error.WriteLine("GatewayStub: cannot listen: " & ex.Message)
             Return 1

@@ -72,6 +72,14 @@ Public Class StubGateway
         _config(1) = CUShort(ConfigLength)
     End Sub
 
+    ''' <summary>Takes a configuration saved by the program (its registers little-endian) as the block held.</summary>
+    Public Sub LoadConfig(data As Byte())
+        If data.Length <> ConfigLength * 2 Then Throw New ArgumentException("not a configuration of " & ConfigLength & " registers")
+        SyncLock _lock
+            Buffer.BlockCopy(data, 0, _config, 0, data.Length)
+        End SyncLock
+    End Sub
+
     ''' <summary>The Modbus TCP port (the one actually bound once started).</summary>
     Public ReadOnly Property Port As Integer
         Get
