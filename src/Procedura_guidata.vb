@@ -33,10 +33,10 @@ Public Class Procedura_guidata
     Public connesso As Boolean = False
     Private ricercaTask As Task(Of Boolean)
     Private ricercaPerTest As Boolean
-    Public testItems() As clsTCPstatusItem
+    Private testItems() As clsTCPstatusItem
     Private testUnit As Byte
     Public immagineFw() As Byte
-    Public bloccoFw As Integer
+    Private bloccoFw As Integer
 
     Private pagineCfg() As TabPage
     Private campiCfg() As Control

@@ -103,11 +103,15 @@ Public Class clsModbusTCP
         Return b
     End Function
 
+    Private Function richiestaLettura(ByVal unit As Byte, ByVal fc As Byte, ByVal addr As Integer, ByVal qty As Integer) As Byte()
+        Return richiesta(unit, New Byte() {fc, CByte(addr >> 8), CByte(addr And &HFF), CByte(qty >> 8), CByte(qty And &HFF)})
+    End Function
+
     ''' <summary>
     ''' Function 3 (holding) or 4 (input registers): qty registers from addr.
     ''' </summary>
     Public Function leggiRegistri(ByVal unit As Byte, ByVal fc As Byte, ByVal addr As Integer, ByVal qty As Integer) As UShort()
-        Dim r() As Byte = richiesta(unit, New Byte() {fc, CByte(addr >> 8), CByte(addr And &HFF), CByte(qty >> 8), CByte(qty And &HFF)})
+        Dim r() As Byte = richiestaLettura(unit, fc, addr, qty)
         Dim v(qty - 1) As UShort
         For i As Integer = 0 To qty - 1
             v(i) = CUShort(CInt(r(2 + 2 * i)) << 8 Or r(3 + 2 * i))
@@ -119,7 +123,7 @@ Public Class clsModbusTCP
     ''' Function 1 (coils) or 2 (discrete inputs): qty bits from addr.
     ''' </summary>
     Public Function leggiBit(ByVal unit As Byte, ByVal fc As Byte, ByVal addr As Integer, ByVal qty As Integer) As Boolean()
-        Dim r() As Byte = richiesta(unit, New Byte() {fc, CByte(addr >> 8), CByte(addr And &HFF), CByte(qty >> 8), CByte(qty And &HFF)})
+        Dim r() As Byte = richiestaLettura(unit, fc, addr, qty)
         Dim v(qty - 1) As Boolean
         For i As Integer = 0 To qty - 1
             v(i) = (r(2 + i \ 8) And (1 << (i Mod 8))) <> 0

@@ -47,8 +47,6 @@ Public Class StubGateway
     Private _nextBlock As Integer
     Private ReadOnly _image As New List(Of Byte)
     Private _firmwareImage As Byte()
-    Private ReadOnly _fwEnd(2) As UShort
-    Private ReadOnly _lastBlock(1 + MaxBlockBytes \ 2) As UShort   ' 5100..5201: index, count, 100 data registers
 
     Private _listener As TcpListener
     Private _httpListener As TcpListener
@@ -87,13 +85,6 @@ Public Class StubGateway
         End Get
     End Property
 
-    ''' <summary>The simulated devices, as "P:A".</summary>
-    Public ReadOnly Property Devices As IReadOnlyList(Of String)
-        Get
-            Return _deviceNames.AsReadOnly()
-        End Get
-    End Property
-
     ''' <summary>A copy of the configuration block (registers 1000 .. 1000+LEN-1).</summary>
     Public ReadOnly Property ConfigBlock As UShort()
         Get
@@ -108,14 +99,6 @@ Public Class StubGateway
         Get
             SyncLock _lock
                 Return _status
-            End SyncLock
-        End Get
-    End Property
-
-    Public ReadOnly Property InBootLoader As Boolean
-        Get
-            SyncLock _lock
-                Return _inBootLoader
             End SyncLock
         End Get
     End Property
@@ -295,7 +278,7 @@ Public Class StubGateway
     End Class
 
     ''' <summary>Answers one request PDU (for the given unit id) with a response PDU.</summary>
-    Public Function HandlePdu(unit As Byte, pdu As Byte()) As Byte()
+    Private Function HandlePdu(unit As Byte, pdu As Byte()) As Byte()
         Dim fc As Byte = pdu(0)
         Try
             Select Case fc
@@ -359,14 +342,8 @@ Public Class StubGateway
                     v = FirmwareVersion
                 ElseIf a >= ConfigBase AndAlso a < ConfigBase + ConfigLength Then
                     v = _config(a - ConfigBase)
-                ElseIf a = RegFwCommand Then
-                    v = If(_inBootLoader, BootLoaderKey, 0)
-                ElseIf a >= RegFwEnd AndAlso a <= RegFwEnd + 2 Then
-                    v = _fwEnd(a - RegFwEnd)
                 ElseIf a = RegFwStatus Then
                     v = _status
-                ElseIf a >= RegFwBlock AndAlso a < RegFwBlock + _lastBlock.Length Then
-                    v = _lastBlock(a - RegFwBlock)
                 Else
                     Throw New ModbusError(2)
                 End If
@@ -385,7 +362,7 @@ Public Class StubGateway
                 Next
             ElseIf start = RegFwCommand AndAlso n = 1 Then
                 FirmwareCommand(values(0))
-            ElseIf start = RegFwBlock AndAlso n >= 2 AndAlso n <= _lastBlock.Length Then
+            ElseIf start = RegFwBlock AndAlso n >= 2 AndAlso n <= 2 + MaxBlockBytes \ 2 Then
                 FirmwareBlock(values)
             ElseIf start = RegFwEnd AndAlso n = 3 Then
                 FirmwareEnd(values)
@@ -420,17 +397,10 @@ Public Class StubGateway
             _image.Add(CByte(If(k Mod 2 = 0, w >> 8, w And &HFF)))
         Next
         _nextBlock += 1
-        Array.Clear(_lastBlock, 0, _lastBlock.Length)
-        For k = 0 To values.Length - 1
-            _lastBlock(k) = CUShort(values(k))
-        Next
     End Sub
 
     Private Sub FirmwareEnd(values As Integer())
         If Not _inBootLoader Then Throw New ModbusError(4)
-        For k = 0 To 2
-            _fwEnd(k) = CUShort(values(k))
-        Next
         Dim length = (CLng(values(0)) << 16) Or values(1)
         Dim sum = 0
         For Each b In _image
