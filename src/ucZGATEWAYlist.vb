@@ -26,6 +26,7 @@ Public Class ucZGATEWAYlist
         Dim i As Integer
         For i = 0 To items.Length - 1
             Me.Controls.Remove(items(i))
+            items(i).Dispose()
         Next
         ReDim items(-1)
         next_item = 0
@@ -57,6 +58,7 @@ Public Class ucZGATEWAYlist
         Dim temp(next_item - 2) As ucZGATEWAYitem
         Dim x As ucZGATEWAYitem = items(pos)
         Me.Controls.Remove(x)
+        x.Dispose()
         If next_item > 1 Then
             ' Copy every row except pos, keeping the order of the rest.
             For i = 0 To pos - 1

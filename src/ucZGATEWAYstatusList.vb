@@ -14,6 +14,7 @@ Public Class ucZGATEWAYstatusList
         Dim i As Integer
         For i = 0 To items.Length - 1
             Me.Controls.Remove(items(i))
+            items(i).Dispose()
         Next
         ReDim items(-1)
 

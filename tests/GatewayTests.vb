@@ -71,6 +71,8 @@ Public Class GatewayTests
         Dim rows() As ucZGATEWAYstatusItem = f.ucTCPstat.items
         Assert.Equal(New String() {"3007", CStr(3008L * 65536 + 3009), "1", ""}, rows.Select(Function(r) r.txtTCPVal.Text).ToArray())
         Assert.Equal(New String() {"OK", "OK", "OK", "FAIL"}, rows.Select(Function(r) r.txtTCPstat.Text).ToArray())
+        f.mostraTest(f.leggiBloccoGateway(Nothing))
+        Assert.True(rows.All(Function(r) r.IsDisposed))
     End Sub
 
     <Fact>
