@@ -1206,9 +1206,9 @@ Partial Class Procedura_guidata
         resources.ApplyResources(Me.Label208, "Label208")
         Me.Label208.ForeColor = System.Drawing.Color.White
         Me.Label208.ImageKey = My.Resources.Resources.TCPitem
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeNetworkPages()
+        InitializeTransferPages()
+        InitializeUnusedPagesAndForm()
     End Sub
     Friend WithEvents btnIndietro As System.Windows.Forms.Button
     Friend WithEvents btnAvanti As System.Windows.Forms.Button

@@ -5,7 +5,7 @@ Partial Class Procedura_guidata
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla nell'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeNetworkPages()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Procedura_guidata))
         Me.Label208.Name = "Label208"
         Me.ComboBox5.BackColor = System.Drawing.Color.LightSkyBlue

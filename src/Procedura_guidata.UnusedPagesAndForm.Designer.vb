@@ -5,7 +5,7 @@ Partial Class Procedura_guidata
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla nell'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeUnusedPagesAndForm()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Procedura_guidata))
         Me.GroupBox18.Controls.Add(Me.PictureBox6)
         resources.ApplyResources(Me.GroupBox18, "GroupBox18")
