@@ -108,7 +108,7 @@ Public Class frmTCPcfgItem
         DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Hide()
     End Sub
-    Private Sub frmINOUT_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTCPcfgItem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

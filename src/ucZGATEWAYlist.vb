@@ -176,7 +176,7 @@ Public Class ucZGATEWAYlist
     ''' <summary>
     ''' A click on the empty background deselects all rows.
     ''' </summary>
-    Private Sub ucZLINKlist_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+    Private Sub ucZGATEWAYlist_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
         Dim i As Integer
         For i = 0 To next_item - 1
             items(i).selezionata(False)

@@ -76,7 +76,7 @@ Public Class ucZGATEWAYstatusItem
 
     End Sub
 
-    Private Sub ucZLINKitem_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+    Private Sub ucZGATEWAYstatusItem_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
 
     End Sub
 
@@ -98,7 +98,7 @@ Public Class ucZGATEWAYstatusItem
 
     End Sub
 
-    Private Sub txt485did_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtTCPVal.MouseClick
+    Private Sub txtTCPVal_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtTCPVal.MouseClick
 
     End Sub
 
@@ -110,7 +110,7 @@ Public Class ucZGATEWAYstatusItem
 
     End Sub
 
-    Private Sub txt485nreg_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtTCPdt.MouseClick
+    Private Sub txtTCPdt_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtTCPdt.MouseClick
 
     End Sub
 
@@ -118,7 +118,7 @@ Public Class ucZGATEWAYstatusItem
 
     End Sub
 
-    Private Sub txt485addr_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtTCPstat.MouseClick
+    Private Sub txtTCPstat_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtTCPstat.MouseClick
 
     End Sub
 End Class

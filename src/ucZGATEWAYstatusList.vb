@@ -48,7 +48,7 @@ Public Class ucZGATEWAYstatusList
         h = 21
     End Sub
 
-    Private Sub ucZLINKlist_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+    Private Sub ucZGATEWAYstatusList_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
 
     End Sub
 
