@@ -267,8 +267,7 @@ Public Class frmTCPcfgItem
             cmbRisorsaDispositivo.Items.Clear()
             Dim r As ArrayList = DirectCast(risorse.Item(dx), ArrayList)
 
-            Dim scount As Integer = r.Count - 1
-            For i = 0 To scount
+            For i = 0 To r.Count - 1
                 cmbRisorsaDispositivo.Items.Add(r.Item(i))
             Next
             cmbRisorsaDispositivo.SelectedIndex = 0
